@@ -119,6 +119,12 @@ Public Class Form1
 
 
     Private mouse_cursor As Point
+    Private Sub lbltime_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' e is relative to the control pressed, so take the press in screen coordinates and keep
+        ' the offset from it to the form's corner.
+        Dim ps As Point = CType(sender, Control).PointToScreen(e.Location)
+        mouse_cursor = New Point(Left - ps.X, Top - ps.Y)
+    End Sub
     Private Sub min_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove, lbltime.MouseMove
         ' Opacity is bound to form1_opacity with OnPropertyChanged, so this also writes 1 into the
         ' setting.

@@ -1,0 +1,3 @@
+Public Class Calendar
+
+End Class
