@@ -56,7 +56,7 @@ Public Class Form1
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ' Timer2 ticks 10000 ms after it is enabled and then disables itself, so it fires once.
-        ' The 0.7 also goes into form1_opacity.
+        ' Form1_FormClosing stores the opacity in force into form1_opacity.
         Opacity = 0.7
         Timer2.Enabled = False
     End Sub
@@ -69,7 +69,7 @@ Public Class Form1
 
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
-        ' Each opacity item stores its value in form1_opacity through the Opacity binding.
+        ' Form1_FormClosing stores the opacity chosen here into form1_opacity.
         Opacity = 0.1
     End Sub
     Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
@@ -104,8 +104,15 @@ Public Class Form1
         Me.Close()
     End Sub
 
+    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' A Form has no OpacityChanged or TopMostChanged event, so their bindings never write back:
+        ' store both here, before the settings are saved on exit.
+        My.Settings.form1_opacity = Opacity
+        My.Settings.form1_topmost = TopMost
+    End Sub
+
     Private Sub OnlyOnDesktopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OnlyOnDesktopToolStripMenuItem.Click
-        ' TopMost is bound to form1_topmost, so this choice is saved as well.
+        ' Form1_FormClosing stores this choice into form1_topmost, so it is saved as well.
         Me.TopMost = False
     End Sub
 
@@ -126,8 +133,7 @@ Public Class Form1
         mouse_cursor = New Point(Left - ps.X, Top - ps.Y)
     End Sub
     Private Sub min_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove, lbltime.MouseMove
-        ' Opacity is bound to form1_opacity with OnPropertyChanged, so this also writes 1 into the
-        ' setting.
+        ' Form1_FormClosing stores the opacity in force into form1_opacity.
         Opacity = 1
         Timer2.Enabled = True
         If e.Button = Windows.Forms.MouseButtons.Left Then

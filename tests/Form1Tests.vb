@@ -167,16 +167,22 @@ Public Class Form1Tests
     <Fact>
     Public Sub Close_EndsTheProgramAndSavesTheSettings()
         ZalbeVia.My.Settings.form1_location = New Point(0, 0)
+        ZalbeVia.My.Settings.form1_opacity = 1
+        ZalbeVia.My.Settings.form1_topmost = True
         ZalbeVia.My.Settings.Save()
         Dim closed As Form1 = Nothing
         RunProgram(Sub(f)
                        closed = f
                        f.Location = New Point(210, 70)
+                       f.ToolStripMenuItem7.PerformClick()
+                       f.OnlyOnDesktopToolStripMenuItem.PerformClick()
                        f.CloseWidgetToolStripMenuItem.PerformClick()
                    End Sub)
         Assert.True(closed.IsDisposed)
         ZalbeVia.My.Settings.Reload()
         Assert.Equal(New Point(210, 70), ZalbeVia.My.Settings.form1_location)
+        Assert.Equal(0.3, ZalbeVia.My.Settings.form1_opacity, 2)
+        Assert.False(ZalbeVia.My.Settings.form1_topmost)
     End Sub
 
 End Class
