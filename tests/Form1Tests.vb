@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' The jobs of shared/JOBS.md, through Form1 as My.Application starts it. The tests share one
 ' thread (xunit runs the tests of a class one after another), as the program's forms do.
 Public Class Form1Tests
