@@ -45,8 +45,9 @@ Public Class Form1
     End Sub
 
     Private Sub MoreFontsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoreFontsToolStripMenuItem.Click
-        FontDialog1.ShowDialog()
-        lbltime.Font = FontDialog1.Font
+        If FontDialog1.ShowDialog() = DialogResult.OK Then
+            lbltime.Font = FontDialog1.Font
+        End If
     End Sub
 
     Private Sub CalendarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalendarToolStripMenuItem.Click

@@ -120,7 +120,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub FontsMenu_KeepsTheSizeAsAnIntegerInWorldUnits()
+    Public Sub FontsMenu_KeepsTheSizeAsAnIntegerInWorldUnitsAndMoreFontsAppliesOnlyOnOK()
         Using f = ShowForm1()
             For Each item In {f.GeorgiaDefaultToolStripMenuItem1, f.ArialToolStripMenuItem1, f.TimesNewRomanToolStripMenuItem1, f.VerdanaToolStripMenuItem1}
                 f.lbltime.Font = New Font("Arial", 20.25F)
@@ -129,14 +129,18 @@ Public Class Form1Tests
                 Assert.Equal(GraphicsUnit.World, f.lbltime.Font.Unit)
             Next
             f.FontDialog1.Font = New Font("Verdana", 30.0F)
-            Dim closeDialog As EventHandler = Nothing
-            closeDialog = Sub()
-                              RemoveHandler Application.Idle, closeDialog
-                              Application.OpenForms.Cast(Of Form)().Last().Close()
-                          End Sub
-            AddHandler Application.Idle, closeDialog
-            f.MoreFontsToolStripMenuItem.PerformClick()
-            Assert.Same(f.FontDialog1.Font, f.lbltime.Font)
+            Dim before As Font = f.lbltime.Font
+            For Each ok In {False, True}
+                Dim pressButton As EventHandler = Nothing
+                pressButton = Sub()
+                                  RemoveHandler Application.Idle, pressButton
+                                  Dim dialog As Form = Application.OpenForms.Cast(Of Form)().Last()
+                                  If ok Then dialog.AcceptButton.PerformClick() Else dialog.CancelButton.PerformClick()
+                              End Sub
+                AddHandler Application.Idle, pressButton
+                f.MoreFontsToolStripMenuItem.PerformClick()
+                Assert.Same(If(ok, f.FontDialog1.Font, before), f.lbltime.Font)
+            Next
         End Using
     End Sub
 
