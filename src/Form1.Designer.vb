@@ -39,7 +39,7 @@ Partial Class Form1
         Me.OnlyOnDesktopToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OnTopOfAllWindowsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FontsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.GeorgiaDefaultToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.GautamiDefaultToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ArialToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.TimesNewRomanToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.VerdanaToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -166,16 +166,16 @@ Partial Class Form1
         '
         'FontsToolStripMenuItem1
         '
-        Me.FontsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GeorgiaDefaultToolStripMenuItem1, Me.ArialToolStripMenuItem1, Me.TimesNewRomanToolStripMenuItem1, Me.VerdanaToolStripMenuItem1, Me.ToolStripMenuItem4, Me.MoreFontsToolStripMenuItem})
+        Me.FontsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GautamiDefaultToolStripMenuItem1, Me.ArialToolStripMenuItem1, Me.TimesNewRomanToolStripMenuItem1, Me.VerdanaToolStripMenuItem1, Me.ToolStripMenuItem4, Me.MoreFontsToolStripMenuItem})
         Me.FontsToolStripMenuItem1.Name = "FontsToolStripMenuItem1"
         Me.FontsToolStripMenuItem1.Size = New System.Drawing.Size(174, 22)
         Me.FontsToolStripMenuItem1.Text = "Fonts"
         '
-        'GeorgiaDefaultToolStripMenuItem1
+        'GautamiDefaultToolStripMenuItem1
         '
-        Me.GeorgiaDefaultToolStripMenuItem1.Name = "GeorgiaDefaultToolStripMenuItem1"
-        Me.GeorgiaDefaultToolStripMenuItem1.Size = New System.Drawing.Size(172, 22)
-        Me.GeorgiaDefaultToolStripMenuItem1.Text = "Gautami (Default)"
+        Me.GautamiDefaultToolStripMenuItem1.Name = "GautamiDefaultToolStripMenuItem1"
+        Me.GautamiDefaultToolStripMenuItem1.Size = New System.Drawing.Size(172, 22)
+        Me.GautamiDefaultToolStripMenuItem1.Text = "Gautami (Default)"
         '
         'ArialToolStripMenuItem1
         '
@@ -285,7 +285,7 @@ Partial Class Form1
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents FontsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GeorgiaDefaultToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GautamiDefaultToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ArialToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TimesNewRomanToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VerdanaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

@@ -15,7 +15,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub GeorgiaDefaultToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GeorgiaDefaultToolStripMenuItem1.Click
+    Private Sub GautamiDefaultToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GautamiDefaultToolStripMenuItem1.Click
         Dim font_size As Integer
         ' Font.Size is a Single, so storing it in an Integer rounds it. For example, 20.25 becomes
         ' 20.

@@ -122,7 +122,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub FontsMenu_KeepsTheSizeAsAnIntegerInWorldUnitsAndMoreFontsAppliesOnlyOnOK()
         Using f = ShowForm1()
-            For Each item In {f.GeorgiaDefaultToolStripMenuItem1, f.ArialToolStripMenuItem1, f.TimesNewRomanToolStripMenuItem1, f.VerdanaToolStripMenuItem1}
+            For Each item In {f.GautamiDefaultToolStripMenuItem1, f.ArialToolStripMenuItem1, f.TimesNewRomanToolStripMenuItem1, f.VerdanaToolStripMenuItem1}
                 f.lbltime.Font = New Font("Arial", 20.25F)
                 item.PerformClick()
                 Assert.Equal(20.0F, f.lbltime.Font.Size)
