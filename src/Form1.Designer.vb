@@ -24,7 +24,7 @@ Partial Class Form1
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.CalendarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripSeparator
-        Me.TransparencyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OpacityToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem
@@ -63,7 +63,7 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CalendarToolStripMenuItem, Me.ToolStripMenuItem3, Me.TransparencyToolStripMenuItem, Me.ViewToolStripMenuItem, Me.FontsToolStripMenuItem1, Me.ToolStripMenuItem5, Me.AboutToolStripMenuItem, Me.CloseWidgetToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CalendarToolStripMenuItem, Me.ToolStripMenuItem3, Me.OpacityToolStripMenuItem, Me.ViewToolStripMenuItem, Me.FontsToolStripMenuItem1, Me.ToolStripMenuItem5, Me.AboutToolStripMenuItem, Me.CloseWidgetToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(175, 170)
         '
@@ -78,12 +78,12 @@ Partial Class Form1
         Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
         Me.ToolStripMenuItem3.Size = New System.Drawing.Size(171, 6)
         '
-        'TransparencyToolStripMenuItem
+        'OpacityToolStripMenuItem
         '
-        Me.TransparencyToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripMenuItem8, Me.ToolStripMenuItem9, Me.ToolStripMenuItem10, Me.ToolStripMenuItem11, Me.ToolStripMenuItem12, Me.ToolStripMenuItem13, Me.ToolStripMenuItem14})
-        Me.TransparencyToolStripMenuItem.Name = "TransparencyToolStripMenuItem"
-        Me.TransparencyToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
-        Me.TransparencyToolStripMenuItem.Text = "Opacity"
+        Me.OpacityToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripMenuItem8, Me.ToolStripMenuItem9, Me.ToolStripMenuItem10, Me.ToolStripMenuItem11, Me.ToolStripMenuItem12, Me.ToolStripMenuItem13, Me.ToolStripMenuItem14})
+        Me.OpacityToolStripMenuItem.Name = "OpacityToolStripMenuItem"
+        Me.OpacityToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
+        Me.OpacityToolStripMenuItem.Text = "Opacity"
         '
         'ToolStripMenuItem2
         '
@@ -297,7 +297,7 @@ Partial Class Form1
     Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
     Friend WithEvents CalendarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
-    Friend WithEvents TransparencyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpacityToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem

@@ -100,7 +100,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub OpacityMenu_EachItemSetsItsTenth()
         Using f = ShowForm1()
-            Dim items = f.TransparencyToolStripMenuItem.DropDownItems
+            Dim items = f.OpacityToolStripMenuItem.DropDownItems
             For i = 0 To 9
                 items(i).PerformClick()
                 Assert.Equal((i + 1) / 10, f.Opacity, 2)
