@@ -63,7 +63,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub min_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseLeave, lbltime.MouseLeave, lbltime.MouseLeave
+    Private Sub lbltime_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseLeave, lbltime.MouseLeave
         Timer1.Enabled = True
 
     End Sub
@@ -126,23 +126,23 @@ Public Class Form1
     End Sub
 
 
-    Private mouse_cursor As Point
+    Private cursor_offset As Point
     Private Sub lbltime_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         ' e is relative to the control pressed, so take the press in screen coordinates and keep
         ' the offset from it to the form's corner.
         Dim ps As Point = CType(sender, Control).PointToScreen(e.Location)
-        mouse_cursor = New Point(Left - ps.X, Top - ps.Y)
+        cursor_offset = New Point(Left - ps.X, Top - ps.Y)
     End Sub
-    Private Sub min_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove, lbltime.MouseMove
+    Private Sub lbltime_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove, lbltime.MouseMove
         ' Form1_FormClosing stores the opacity in force into form1_opacity.
         Opacity = 1
         Timer2.Enabled = True
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Dim ps As Point = MousePosition
-            ' The form's corner is set to the cursor position shifted by mouse_cursor, so
-            ' mouse_cursor must hold the offset from cursor to corner. Cursor (500, 300) with
+            ' The form's corner is set to the cursor position shifted by cursor_offset, the offset
+            ' from cursor to corner. Cursor (500, 300) with
             ' offset (-40, -10) puts the form at (460, 290).
-            ps.Offset(mouse_cursor.X, mouse_cursor.Y)
+            ps.Offset(cursor_offset.X, cursor_offset.Y)
             ' Location is bound to form1_location, so each drag step updates that setting.
             Me.Location = ps
         End If
