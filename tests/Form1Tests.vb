@@ -1,5 +1,6 @@
-' The jobs of shared/JOBS.md, through Form1 as My.Application starts it. The tests share one
-' thread (xunit runs the tests of a class one after another), as the program's forms do.
+' The widget's clock, drag, menu and settings, run through Form1 as My.Application starts it.
+' The tests share one thread (xunit runs the tests of a class one after another), as the
+' program's forms do.
 Public Class Form1Tests
 
     ' Runs the program through My.Application; whileShown gets Form1 once it is shown and must
